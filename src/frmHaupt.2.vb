@@ -447,7 +447,7 @@ Partial Friend Class frmHaupt
             nodKategorie.SelectedImageIndex = nodKategorie.ImageIndex
             ' For category nodes the Tag holds the node type, whereas for content nodes it holds
             ' an InhaltRow (see cmdÄndern_Click).
-            nodKategorie.Tag = enumKnotenTyp.Kategorie
+            nodKategorie.Tag = enumKnotenTyp.Datenträger
         Next
     End Sub
 

@@ -1,7 +1,6 @@
 Option Explicit On
 
 Imports System.IO
-Imports System.ComponentModel
 Imports SearchBackups.frmHaupt.enumKnotenTyp
 Imports Framework
 
@@ -184,7 +183,7 @@ Partial Friend Class frmHaupt
                         objTreeNode.SelectedImageIndex = objTreeNode.ImageIndex
 
                         'hängt den Knotentypen an an
-                        objTreeNode.Tag = enumKnotenTyp.Datenträger
+                        objTreeNode.Tag = enumKnotenTyp.Medium
                     Next
                 Case enumKnotenTyp.Medium
                     'nötige Informationen holen

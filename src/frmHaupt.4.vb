@@ -169,10 +169,11 @@ Partial Friend Class frmHaupt
 
 #End Region
 
-    Private Enum enumKnotenTyp As Integer
+    Friend Enum enumKnotenTyp As Integer
         Kategorie = 0
         Datenträger = 1
         OrdnerDatei = 2
+        Medium = 3
     End Enum
 
 End Class

@@ -373,6 +373,7 @@ Partial Class frmHaupt
         '
         'mnuAutomatischesUpdate
         '
+        Me.mnuAutomatischesUpdate.CheckOnClick = True
         Me.mnuAutomatischesUpdate.Name = "mnuAutomatischesUpdate"
         Me.mnuAutomatischesUpdate.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.A), System.Windows.Forms.Keys)
         Me.mnuAutomatischesUpdate.Size = New System.Drawing.Size(152, 22)
