@@ -256,13 +256,13 @@ Public Class frmImport
         Me.Close()
     End Sub
     ''' <summary>
-    ''' Walks backwards to the nearest earlier folder whose path contains this folder's path. The
-    ''' match is on any substring, not only a prefix. The walk assumes parents are listed before
+    ''' Walks backwards to the nearest earlier folder whose path, with a backslash, begins this
+    ''' folder's path, so "\docsx" is no child of "\docs". The walk assumes parents are listed before
     ''' their children. It returns -1 when nothing matches, and the caller maps -1 to the root node.
     ''' </summary>
     Private Function holeElternOrdnerID(ByVal intPosition As Integer) As Long
         For i As Integer = intPosition - 1 To 0 Step -1
-            If strOrdnerliste(intPosition)(0).Contains(strOrdnerliste(i)(0)) Then
+            If strOrdnerliste(intPosition)(0).StartsWith(strOrdnerliste(i)(0) & "\") Then
                 Return lngInhaltIDOrdner(i)
             End If
         Next

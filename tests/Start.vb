@@ -47,4 +47,42 @@ Friend Module Start
         Return Nothing
     End Function
 
+    ''' <summary>
+    ''' A handler for the file dialogs: types the file name and confirms.
+    ''' </summary>
+    Public Function Datei(ByVal strName As String) As Action(Of Form)
+        Return Sub(frmDialog)
+                   For Each objFeld As Control In frmDialog.Controls
+                       If TypeOf objFeld Is ComboBox AndAlso CType(objFeld, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then objFeld.Text = strName
+                   Next
+                   CType(frmDialog.AcceptButton, Button).PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>
+    ''' Writes a listing file (.idx) as the program imports it: a header, the folders, the files.
+    ''' </summary>
+    Public Function Listing(ByVal strName As String, ByVal ParamArray strZeilen() As String) As String
+        Dim strDatei As String = Path.Combine(Path.GetTempPath(), strName & ".idx")
+        File.WriteAllText(strDatei, String.Join(vbCrLf, strZeilen) & vbCrLf & vbCrLf)
+        Return strDatei
+    End Function
+
+    ''' <summary>
+    ''' Imports a listing through Datei, Daten importieren, as its user does, and gives the new medium's ID.
+    ''' </summary>
+    Public Function Importiere(ByVal strDatei As String) As Long
+        Dim frmHaupt As frmHaupt = Hauptfenster()
+        Ausführen(Sub() frmHaupt.mnuDatenImportieren.PerformClick(), Datei(strDatei),
+                  Sub(frmDialog)
+                                  ' Mono's combo boxes show no first entry of their lists: the user chooses one.
+                                  Dim frmDaten As frmImport = CType(frmDialog, frmImport)
+                                  frmDaten.cboBenutzerfeld1.SelectedIndex = 0
+                                  frmDaten.cboBenutzerfeld2.SelectedIndex = 0
+                                  frmDaten.cboBenutzerfeld3.SelectedIndex = 0
+                                  frmDaten.cmdImportieren.PerformClick()
+                              End Sub, Antwort(DialogResult.OK))
+        Return CLng(Common.Instance.objMedienTableAdapter.ScalarMaxID)
+    End Function
+
 End Module
