@@ -142,6 +142,8 @@ Partial Friend Class frmHinzufügen
         End If
 
         ' Askync Event abfangen
+        ' Without WMI (as under Mono) the dialog goes on without the watcher.
+        Try
         objWatcher = New ManagementOperationObserver
 
         objConnectionOptions = New ConnectionOptions
@@ -149,7 +151,6 @@ Partial Friend Class frmHinzufügen
 
         objManagementScope = New ManagementScope("root\CIMV2", objConnectionOptions)
 
-        Try
             objQuery = New WqlEventQuery
             objQuery.EventClassName = "__InstanceModificationEvent"
             ' 100 ticks is 0.01 ms. This is the WMI polling interval for the event query.
@@ -163,6 +164,8 @@ Partial Friend Class frmHinzufügen
             AddHandler objManagementEventWatcher.EventArrived, AddressOf CDREventArrived
             objManagementEventWatcher.Start()
         Catch ex As Exception
+            ' A watcher that could not start is dropped, so FormClosing does not stop it.
+            objManagementEventWatcher = Nothing
         End Try
 
     End Sub
@@ -225,7 +228,8 @@ Partial Friend Class frmHinzufügen
     Private Delegate Sub updateDriveLaufwerk(ByVal strLaufwerk As String)
     Private Sub frmHinzufügen_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
-        objManagementEventWatcher.Stop()
+        ' Nothing when WMI could not be reached or the watcher not started in Load.
+        If objManagementEventWatcher IsNot Nothing Then objManagementEventWatcher.Stop()
 
     End Sub
     ''' <summary>

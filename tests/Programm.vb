@@ -9,6 +9,7 @@ Friend Module Programm
     Private objUI As Control
     Private lstBehandler As New Queue(Of Action(Of Form))
     Private lstBekannt As New List(Of Form)
+    Private objFehlerImBehandler As Exception
 
     Private Sub starte()
         Dim objBereit As New ManualResetEvent(False)
@@ -29,10 +30,23 @@ Friend Module Programm
 
     Private Sub prüfeFenster(ByVal sender As Object, ByVal e As EventArgs)
         For Each frmOffen As Form In Application.OpenForms
+            If frmOffen.Modal AndAlso frmOffen.Visible AndAlso Not lstBekannt.Contains(frmOffen) AndAlso lstBehandler.Count = 0 Then
+                ' A window that no test expects would wait for a person: close it and say so.
+                Console.WriteLine("Unexpected window: " & frmOffen.Text)
+                frmOffen.DialogResult = DialogResult.Cancel
+            End If
             If frmOffen.Modal AndAlso frmOffen.Visible AndAlso Not lstBekannt.Contains(frmOffen) AndAlso lstBehandler.Count > 0 Then
                 lstBekannt.Add(frmOffen)
                 Dim objBehandler As Action(Of Form) = lstBehandler.Dequeue()
-                objUI.BeginInvoke(Sub() objBehandler(frmOffen))
+                objUI.BeginInvoke(Sub()
+                                      Try
+                                          objBehandler(frmOffen)
+                                      Catch ex As Exception
+                                          ' A failed check closes the window, so that the test can report it.
+                                          objFehlerImBehandler = ex
+                                          frmOffen.DialogResult = DialogResult.Cancel
+                                      End Try
+                                  End Sub)
                 Exit For
             End If
         Next
@@ -43,9 +57,12 @@ Friend Module Programm
     ''' </summary>
     Public Sub Ausführen(ByVal objAktion As Action, ByVal ParamArray objBehandler() As Action(Of Form))
         If objUI Is Nothing Then starte()
+        ' Every test begins with the program started.
+        If Not blnGestartet Then Hauptfenster()
         Dim objFehler As Exception = Nothing
         objUI.Invoke(Sub()
                          lstBehandler.Clear()
+                         objFehlerImBehandler = Nothing
                          For Each objEiner As Action(Of Form) In objBehandler
                              lstBehandler.Enqueue(objEiner)
                          Next
@@ -55,6 +72,7 @@ Friend Module Programm
                              objFehler = ex
                          End Try
                      End Sub)
+        If objFehler Is Nothing Then objFehler = objFehlerImBehandler
         If objFehler IsNot Nothing Then Throw New Exception(objFehler.Message, objFehler)
     End Sub
 

@@ -10,9 +10,11 @@ Friend Module Start
     Public ReadOnly Programmordner As String = SearchBackups.My.MyProject.Application.Info.DirectoryPath
     Public lngMedienBeimStart As Long = -1
     Private frmHauptfenster As frmHaupt
+    Public blnGestartet As Boolean
 
     Public Function Hauptfenster() As frmHaupt
-        If frmHauptfenster Is Nothing Then
+        If Not blnGestartet Then
+            blnGestartet = True
             File.WriteAllText(Path.Combine(Programmordner, "CustomerData.xml"),
                 "<structCustomerData><strCustomerID>4711</strCustomerID><strLicenseeName>M&amp;#252;ller</strLicenseeName><strLicenseKey>KEY-1</strLicenseKey></structCustomerData>")
             Ausführen(Sub()
@@ -83,6 +85,34 @@ Friend Module Start
                                   frmDaten.cmdImportieren.PerformClick()
                               End Sub, Antwort(DialogResult.OK))
         Return CLng(Common.Instance.objMedienTableAdapter.ScalarMaxID)
+    End Function
+
+    ''' <summary>
+    ''' Selects a medium in the tree, under its category, as its user does.
+    ''' </summary>
+    Public Function WähleMedium(ByVal lngMedium As Long) As TreeNode
+        Dim objMedium As dsSearchBackups.MedienRow = Common.Instance.objMedienTableAdapter.GetDataByID(lngMedium)(0)
+        Dim nodKategorie As TreeNode = Baum().Nodes(objMedium.Benutzerfeld1ID.ToString())
+        nodKategorie.Expand()
+        Baum().SelectedNode = nodKategorie.Nodes(lngMedium.ToString())
+        Return Baum().SelectedNode
+    End Function
+
+    ''' <summary>
+    ''' Removes a medium that a test imported, with its content, so that the next test finds the
+    ''' catalogue as it was.
+    ''' </summary>
+    Public Sub Entferne(ByVal lngMedium As Long)
+        Common.Instance.objInhaltTableAdapter.DeleteByMediumID(lngMedium)
+        Dim tblMedien As dsSearchBackups.MedienDataTable = Common.Instance.objMedienTableAdapter.GetDataByID(lngMedium)
+        For Each objZeile As DataRow In tblMedien.Rows
+            objZeile.Delete()
+        Next
+        Common.Instance.objMedienTableAdapter.Update(tblMedien)
+    End Sub
+
+    Public Function Medienanzahl() As Long
+        Return CLng(Common.Instance.objMedienTableAdapter.ScalarCount)
     End Function
 
 End Module
