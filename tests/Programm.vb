@@ -44,6 +44,7 @@ Friend Module Programm
                                       Catch ex As Exception
                                           ' A failed check closes the window, so that the test can report it.
                                           objFehlerImBehandler = ex
+                                          Console.WriteLine("Check failed in " & frmOffen.Name & ": " & ex.Message)
                                           frmOffen.DialogResult = DialogResult.Cancel
                                       End Try
                                   End Sub)

@@ -9,6 +9,7 @@ Friend Module Start
 
     Public ReadOnly Programmordner As String = SearchBackups.My.MyProject.Application.Info.DirectoryPath
     Public lngMedienBeimStart As Long = -1
+    Public strHilfeBeimStart As String
     Private frmHauptfenster As frmHaupt
     Public blnGestartet As Boolean
 
@@ -21,6 +22,7 @@ Friend Module Start
                           frmHauptfenster = SearchBackups.My.MyProject.Forms.frmHaupt
                           frmHauptfenster.Show()
                           lngMedienBeimStart = CLng(Common.Instance.objMedienTableAdapter.ScalarCount)
+                          strHilfeBeimStart = LetzteHilfe()
                       End Sub, Antwort(DialogResult.No))
         End If
         Return frmHauptfenster

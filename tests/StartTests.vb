@@ -24,7 +24,25 @@ Public Class StartTests
                       Assert.Equal(6, Baum().Nodes.Count)
                       Assert.Equal(0L, lngMedienBeimStart)
                       Assert.Equal(Text(291), frmHaupt.ToolTipHilfe.GetToolTip(frmHaupt.cmdNeuenDatenträgerHinzufügen))
-                      Assert.Equal(Text(5053), LetzteHilfe())
+                      Assert.Equal(Text(5053), strHilfeBeimStart)
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SpätererStartSätNichtsNeu()
+        Hauptfenster()
+        Ausführen(Sub()
+                      Dim objDaten As New dsSearchBackups
+                      Dim intKategorien As Integer = Common.Instance.objBenutzerfeld1TableAdapter.Fill(objDaten.Benutzerfeld1)
+                      Dim strSprache As String = Einstellung("StandardSprache")
+                      Dim lngMedien As Long = Medienanzahl()
+                      Dim frmZweiter As New frmHaupt()
+                      frmZweiter.Show()
+                      Assert.Equal(intKategorien, Common.Instance.objBenutzerfeld1TableAdapter.Fill(objDaten.Benutzerfeld1))
+                      Assert.Equal(strSprache, Einstellung("StandardSprache"))
+                      Assert.Equal(lngMedien, Medienanzahl())
+                      Assert.Equal(intKategorien, CType(frmZweiter.Controls.Find("tvDatenträger", True)(0), TreeView).Nodes.Count)
+                      frmZweiter.Hide()
                   End Sub)
     End Sub
 
