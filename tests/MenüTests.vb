@@ -49,6 +49,20 @@ Public Class MenüTests
     End Sub
 
     <Fact>
+    Public Sub JedeTextnummerStehtInBeidenSprachdateien()
+        Dim objRDDLL As New RDDLL
+        For Each strSprache As String In {"de", "en"}
+            Dim strAndere As String = Path.Combine(Programmordner, "SB-" & If(strSprache = "de", "en", "de") & ".rd")
+            For Each strZeile As String In File.ReadAllLines(Path.Combine(Programmordner, "SB-" & strSprache & ".rd"))
+                Dim intID As Integer = CInt(strZeile.Substring(0, strZeile.IndexOf("=")))
+                Assert.NotEqual(String.Empty, objRDDLL.RDString(strAndere, intID))
+            Next
+        Next
+        Assert.Equal(String.Empty, objRDDLL.RDString(Path.Combine(Programmordner, "SB-de.rd"), 99999))
+        Assert.Equal(New Size(16, 16), objRDDLL.RDPicture(Path.Combine(Programmordner, "SB.rd"), 1051).Size)
+    End Sub
+
+    <Fact>
     Public Sub UpdatePrüfenUndAutomatischesUpdate()
         Dim strAngebot As String = Path.Combine(Programmordner, "Update.txt")
         Dim strFrage As String = Nothing
