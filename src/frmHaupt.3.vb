@@ -694,7 +694,7 @@ Partial Friend Class frmHaupt
                 lngZeile = .addRow(lngZeilenhöhe)
 
                 'Pfad
-                .ValueText(0, lngZeile) = drInhalt.Ordnerpfad & drInhalt.Name
+                .ValueText(0, lngZeile) = If(drInhalt.Ordner, drInhalt.Ordnerpfad, drInhalt.Ordnerpfad & drInhalt.Name)
 
                 'Größe
                 If drInhalt.Dateigroesse > -1 Then

@@ -61,10 +61,10 @@ Partial Friend Class frmHaupt
             objStreamWriter.WriteLine(objRDDLL.RDString(objCacheBDO.PfadRessourceDateiSprache, 209))
 
             For Each objDatenZeile As dsSearchBackups.InhaltRow In objDatenTabelele.Rows
-                ' Each field is wrapped in double quotes and separated by commas. Path and name
-                ' are joined as stored. The date uses the current culture's short date plus long
+                ' Each field is wrapped in double quotes and separated by commas. A folder row
+                ' holds its own path; a file row's path and name are joined. The date uses the current culture's short date plus long
                 ' time, e.g. "…","1024","…","…".
-                objStreamWriter.WriteLine("""" & objDatenZeile.Ordnerpfad & objDatenZeile.Name & """,""" & objDatenZeile.Dateigroesse.ToString & """,""" & objDatenZeile.Datum.ToShortDateString & " " & objDatenZeile.Datum.ToLongTimeString() & """,""" & objDatenZeile.Beschreibung & """")
+                objStreamWriter.WriteLine("""" & If(objDatenZeile.Ordner, objDatenZeile.Ordnerpfad, objDatenZeile.Ordnerpfad & objDatenZeile.Name) & """,""" & objDatenZeile.Dateigroesse.ToString & """,""" & objDatenZeile.Datum.ToShortDateString & " " & objDatenZeile.Datum.ToLongTimeString() & """,""" & objDatenZeile.Beschreibung & """")
             Next
 
             ' Closing flushes the buffered writer. Without it the last rows may never reach the

@@ -855,7 +855,6 @@ Partial Class frmHaupt
         '
         'cboDatenträgerAktion
         '
-        Me.cboDatenträgerAktion.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.MedienBindingSource, "Benutzerfeld1ID", True))
         Me.cboDatenträgerAktion.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboDatenträgerAktion.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboDatenträgerAktion.FormattingEnabled = True

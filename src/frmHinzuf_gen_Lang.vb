@@ -114,6 +114,15 @@ Partial Friend Class frmHinzufügen
         objCommon.objBenutzerfeld1TableAdapter.Fill(Me.dsSearchBackups.Benutzerfeld1)
         objCommon.objBenutzerfeld2TableAdapter.Fill(Me.dsSearchBackups.Benutzerfeld2)
         objCommon.objBenutzerfeld3TableAdapter.Fill(Me.dsSearchBackups.Benutzerfeld3)
+        If cboBenutzerfeld1.Items.Count > 0 Then
+            cboBenutzerfeld1.SelectedIndex = 0
+        End If
+        If cboBenutzerfeld2.Items.Count > 0 Then
+            cboBenutzerfeld2.SelectedIndex = 0
+        End If
+        If cboBenutzerfeld3.Items.Count > 0 Then
+            cboBenutzerfeld3.SelectedIndex = 0
+        End If
 
         lblBenutzerfeld1.Text = objCommon.holeEinstellung("Benutzerfeld1Name").ToString & objCacheBDO.DOPPELPUNKT
         lblBenutzerfeld2.Text = objCommon.holeEinstellung("Benutzerfeld2Name").ToString & objCacheBDO.DOPPELPUNKT

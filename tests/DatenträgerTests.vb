@@ -1,4 +1,3 @@
-Imports System.Drawing.Printing
 Imports System.IO
 
 ''' <summary>
@@ -24,6 +23,14 @@ Public Class DatenträgerTests
                           Assert.Equal(357.0, CDbl(objMedium("Gesamtgroesse")))
                           Assert.Equal(3L, CLng(objMedium("Dateianzahl")))
                           Assert.Equal(4L, CLng(objMedium("Ordneranzahl")))
+                          ' The user fields left as offered: the first entry of each list, sorted by name.
+                          Dim objDaten As New dsSearchBackups
+                          Common.Instance.objBenutzerfeld1TableAdapter.Fill(objDaten.Benutzerfeld1)
+                          Common.Instance.objBenutzerfeld2TableAdapter.Fill(objDaten.Benutzerfeld2)
+                          Common.Instance.objBenutzerfeld3TableAdapter.Fill(objDaten.Benutzerfeld3)
+                          Assert.Equal(objDaten.Benutzerfeld1(0).ID, objMedium.Benutzerfeld1ID)
+                          Assert.Equal(objDaten.Benutzerfeld2(0).ID, objMedium.Benutzerfeld2ID)
+                          Assert.Equal(objDaten.Benutzerfeld3(0).ID, objMedium.Benutzerfeld3ID)
                           Dim nodMedium As TreeNode = WähleMedium(lngMedium)
                           Assert.Equal("Disk07", Hauptfenster().txtDatenträgerBezeichnung.Text)
                           nodMedium.Expand()
@@ -91,11 +98,20 @@ Public Class DatenträgerTests
             Ausführen(Sub()
                           Dim frmHaupt As frmHaupt = Hauptfenster()
                           WähleMedium(lngMedium)
+                          Dim lngKategorie As Long = Common.Instance.objMedienTableAdapter.ScalarBenutzerfeld1ID(lngMedium)
+                          ' An action first (print the content, back), the box and the button clicked as its user
+                          ' clicks them, leaves the medium's category as it is.
+                          frmHaupt.cboDatenträgerAktion.Focus()
+                          frmHaupt.cboDatenträgerAktion.SelectedIndex = 1
+                          frmHaupt.cmdDatenträgerAktionAusführen.Focus()
+                          frmHaupt.cmdDatenträgerAktionAusführen.PerformClick()
+                          Application.OpenForms.OfType(Of frmDruckansicht)().Last().cmdZurück.PerformClick()
                           frmHaupt.txtDatenträgerBeschreibung.Text = "Urlaub 2020"
                           frmHaupt.txtDatenträgerBeschreibung.DataBindings("Text").WriteValue()
                           frmHaupt.cmdDatenträgerÄndern.PerformClick()
                           Dim objMedium As dsSearchBackups.MedienRow = Common.Instance.objMedienTableAdapter.GetDataByID(lngMedium)(0)
                           Assert.Equal("Urlaub 2020", objMedium.Beschreibung)
+                          Assert.Equal(lngKategorie, objMedium.Benutzerfeld1ID)
                           Dim nodMedium As TreeNode = Baum().Nodes(objMedium.Benutzerfeld1ID.ToString()).Nodes(lngMedium.ToString())
                           Assert.True(nodMedium.IsExpanded)
 
@@ -153,6 +169,32 @@ Public Class DatenträgerTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Prints a preview as its user does, on the default printer (CUPS's PDF printer, which tests/run
+    ''' sets up), and gives the text of the PDF that comes out, as pdftotext lays it out.
+    ''' </summary>
+    Private Shared Function Gedruckt(ByVal frmVorschau As frmDruckansicht) As String
+        Dim objOrdner As New DirectoryInfo(Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF"))
+        Dim lstVorher As New List(Of String)
+        If objOrdner.Exists Then lstVorher.AddRange(From f As FileInfo In objOrdner.GetFiles("*.pdf") Select f.Name)
+        Ausführen(Sub() frmVorschau.cmdDrucken.PerformClick(), Antwort(DialogResult.OK))
+        For i As Integer = 1 To 120
+            Threading.Thread.Sleep(500)
+            objOrdner.Refresh()
+            Dim objNeu As FileInfo = If(objOrdner.Exists, objOrdner.GetFiles("*.pdf").FirstOrDefault(Function(f) Not lstVorher.Contains(f.Name)), Nothing)
+            ' The PDF is whole once CUPS has no job left.
+            If objNeu IsNot Nothing AndAlso Ausgabe("lpstat", "-o") = String.Empty Then Return Ausgabe("pdftotext", "-layout """ & objNeu.FullName & """ -")
+        Next
+        Throw New TimeoutException("No PDF came out in " & objOrdner.FullName)
+    End Function
+
+    Private Shared Function Ausgabe(ByVal strProgramm As String, ByVal strArgumente As String) As String
+        Dim objProzess As Process = Process.Start(New ProcessStartInfo(strProgramm, strArgumente) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim strAusgabe As String = objProzess.StandardOutput.ReadToEnd()
+        objProzess.WaitForExit()
+        Return strAusgabe
+    End Function
+
     <Fact>
     Public Sub DruckansichtUndDruckÜberMehrereSeiten()
         Dim lstZeilen As New List(Of String) From {"SearchBackups|77|UDF", "", "\viele|0|2020-02-01 10:00:00|", ""}
@@ -161,25 +203,37 @@ Public Class DatenträgerTests
         Next
         Dim lngMedium As Long = Importiere(Listing("Viele", lstZeilen.ToArray()))
         Try
-            Dim objVorschau As New PreviewPrintController()
+            Dim frmInfos As frmDruckansicht = Nothing, frmInhalt As frmDruckansicht = Nothing
+            Dim strSeriennummer As String = Nothing
             Ausführen(Sub()
                           WähleMedium(lngMedium)
                           Hauptfenster().mnuDatenträgerinfosDrucken.PerformClick()
-                          Dim frmInfos As frmDruckansicht = Application.OpenForms.OfType(Of frmDruckansicht)().Last()
+                          frmInfos = Application.OpenForms.OfType(Of frmDruckansicht)().Last()
                           Assert.Equal("Viele", frmInfos.ustDruckansicht.ValueText(1, 0))
                           Assert.Equal(Hauptfenster().lblDatenträgerSeriennummer.Text, frmInfos.ustDruckansicht.ValueText(1, 11))
-                          frmInfos.Close()
+                          strSeriennummer = frmInfos.ustDruckansicht.ValueText(0, 11)
 
                           Hauptfenster().mnuDatenträgerinhaltDrucken.PerformClick()
-                          Dim frmInhalt As frmDruckansicht = Application.OpenForms.OfType(Of frmDruckansicht)().Last()
+                          frmInhalt = Application.OpenForms.OfType(Of frmDruckansicht)().Last()
                           Assert.Equal(Text(202), frmInhalt.ustDruckansicht.ValueText(0, 0))
+                          Assert.Equal("\viele", frmInhalt.ustDruckansicht.ValueText(0, 1))
                           Assert.Equal("\viele\datei1.txt", frmInhalt.ustDruckansicht.ValueText(0, 2))
                           Assert.Equal("1", frmInhalt.ustDruckansicht.ValueText(1, 2))
-                          frmInhalt.PrintDocument.PrintController = objVorschau
-                          frmInhalt.cmdDrucken.PerformClick()
-                      End Sub, Antwort(DialogResult.OK))
-            ' 121 rows of 14 pixels do not fit on one page of the print margins.
-            Assert.True(objVorschau.GetPreviewPageInfo().Length > 1)
+                      End Sub)
+            ' On paper, as on the screen.
+            Dim strInfos As String = Gedruckt(frmInfos)
+            Assert.Contains("Viele", strInfos)
+            Assert.Matches(System.Text.RegularExpressions.Regex.Escape(strSeriennummer) & "\s+77\s", strInfos)
+            Dim strInhalt As String = Gedruckt(frmInhalt)
+            Assert.Matches("\\viele\s+-\s", strInhalt)
+            Assert.Matches("\\viele\\datei17\.txt\s+17\s", strInhalt)
+            Assert.Matches("\\viele\\datei120\.txt\s+120\s", strInhalt)
+            ' 121 rows of 14 pixels do not fit on one page of the print margins: pdftotext ends each page with a form feed.
+            Assert.True(strInhalt.Split(ChrW(12)).Length > 2)
+            Ausführen(Sub()
+                          frmInfos.Close()
+                          frmInhalt.Close()
+                      End Sub)
         Finally
             Entferne(lngMedium)
         End Try
@@ -198,7 +252,9 @@ Public Class DatenträgerTests
             Dim strZeilen() As String = File.ReadAllLines(strCSV)
             Assert.Equal(Text(209), strZeilen(0))
             Assert.Equal(7, strZeilen.Length)
+            Assert.StartsWith("""\docs"",""-1"",""", strZeilen(1))
             Assert.StartsWith("""\docs\a.txt"",""100"",""", strZeilen(2))
+            Assert.StartsWith("""\docs\sub"",""-1"",""", strZeilen(3))
             Assert.EndsWith(""",""Datei A""", strZeilen(2))
 
             File.WriteAllText(strCSV, "alt")
@@ -240,12 +296,19 @@ Public Class DatenträgerTests
         Dim lngMedium As Long = Importiere(Disk("Disk13"))
         Dim lstNeu As New List(Of Long) From {lngMedium}
         Try
+            ' The re-read medium sits in the last category, the new one starts in the first.
+            Dim objDaten As New dsSearchBackups
+            Common.Instance.objBenutzerfeld1TableAdapter.Fill(objDaten.Benutzerfeld1)
+            Dim tblMedien As dsSearchBackups.MedienDataTable = Common.Instance.objMedienTableAdapter.GetDataByID(lngMedium)
+            tblMedien(0)("Benutzerfeld1ID") = objDaten.Benutzerfeld1(objDaten.Benutzerfeld1.Rows.Count - 1).ID
+            Common.Instance.objMedienTableAdapter.Update(tblMedien)
             Ausführen(Sub()
                           Dim frmNeu As New frmHinzufügen()
                           frmNeu.Show()
                           Assert.Equal(Text(401), frmNeu.Text)
                           Assert.True(frmNeu.DriveLaufwerk.Items.Count > 0)
                           Assert.Equal(Einstellung("Benutzerfeld1Name") & ":", frmNeu.lblBenutzerfeld1.Text)
+                          Assert.Equal(objDaten.Benutzerfeld1(0).ID, CLng(frmNeu.cboBenutzerfeld1.SelectedValue))
                           frmNeu.Close()
 
                           frmNeu = New frmHinzufügen()
@@ -253,6 +316,7 @@ Public Class DatenträgerTests
                           frmNeu.Show()
                           Assert.Equal(Text(402), frmNeu.Text)
                           Assert.Equal("Disk13", frmNeu.txtBezeichnung.Text)
+                          Assert.Equal(tblMedien(0).Benutzerfeld1ID, CLng(frmNeu.cboBenutzerfeld1.SelectedValue))
                           frmNeu.Close()
                       End Sub)
 

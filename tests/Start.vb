@@ -73,19 +73,13 @@ Friend Module Start
     End Function
 
     ''' <summary>
-    ''' Imports a listing through Datei, Daten importieren, as its user does, and gives the new medium's ID.
+    ''' Imports a listing through Datei, Daten importieren, as its user does, the user fields left as
+    ''' the dialog offers them, and gives the new medium's ID.
     ''' </summary>
     Public Function Importiere(ByVal strDatei As String) As Long
         Dim frmHaupt As frmHaupt = Hauptfenster()
         Ausführen(Sub() frmHaupt.mnuDatenImportieren.PerformClick(), Datei(strDatei),
-                  Sub(frmDialog)
-                                  ' Mono's combo boxes show no first entry of their lists: the user chooses one.
-                                  Dim frmDaten As frmImport = CType(frmDialog, frmImport)
-                                  frmDaten.cboBenutzerfeld1.SelectedIndex = 0
-                                  frmDaten.cboBenutzerfeld2.SelectedIndex = 0
-                                  frmDaten.cboBenutzerfeld3.SelectedIndex = 0
-                                  frmDaten.cmdImportieren.PerformClick()
-                              End Sub, Antwort(DialogResult.OK))
+                  Sub(frmDialog) CType(frmDialog, frmImport).cmdImportieren.PerformClick(), Antwort(DialogResult.OK))
         Return CLng(Common.Instance.objMedienTableAdapter.ScalarMaxID)
     End Function
 

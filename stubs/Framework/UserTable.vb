@@ -128,15 +128,18 @@ Namespace UserControls
                 intSpalteBis += 1
             Loop
 
+            ' Mono places a printer's text in points whatever the page unit, so the page is drawn in
+            ' points; the table's sizes are in hundredths of an inch.
+            objGraphics.PageUnit = GraphicsUnit.Point
             Dim intOben As Integer = objBereich.Top
             Dim intZeile As Integer = Math.Max(y, StaticRowCount)
             For intStatisch As Integer = 0 To Math.Min(StaticRowCount, lstZeilenhöhen.Count) - 1
-                zeichneZeile(objGraphics, intStatisch, x, intSpalteBis, objBereich.Left, intOben)
+                zeichneZeile(objGraphics, intStatisch, x, intSpalteBis, objBereich.Left, intOben, 0.72F)
                 intOben += lstZeilenhöhen(intStatisch)
             Next
             Dim intErsteZeile As Integer = intZeile
             Do While intZeile < lstZeilenhöhen.Count AndAlso (intZeile = intErsteZeile OrElse intOben + lstZeilenhöhen(intZeile) <= objBereich.Bottom)
-                zeichneZeile(objGraphics, intZeile, x, intSpalteBis, objBereich.Left, intOben)
+                zeichneZeile(objGraphics, intZeile, x, intSpalteBis, objBereich.Left, intOben, 0.72F)
                 intOben += lstZeilenhöhen(intZeile)
                 intZeile += 1
             Loop
@@ -158,14 +161,17 @@ Namespace UserControls
             MyBase.OnPaint(e)
             Dim intOben As Integer = AutoScrollPosition.Y
             For intZeile As Integer = 0 To lstZeilenhöhen.Count - 1
-                zeichneZeile(e.Graphics, intZeile, 0, lstSpaltenbreiten.Count, AutoScrollPosition.X, intOben)
+                zeichneZeile(e.Graphics, intZeile, 0, lstSpaltenbreiten.Count, AutoScrollPosition.X, intOben, 1)
                 intOben += lstZeilenhöhen(intZeile)
             Next
         End Sub
 
-        Private Sub zeichneZeile(ByVal objGraphics As Graphics, ByVal intZeile As Integer, ByVal intSpalteVon As Integer, ByVal intSpalteBis As Integer, ByVal intLinks As Integer, ByVal intOben As Integer)
+        ''' <summary>
+        ''' Draws a row with its sizes times the factor, for the unit of the Graphics.
+        ''' </summary>
+        Private Sub zeichneZeile(ByVal objGraphics As Graphics, ByVal intZeile As Integer, ByVal intSpalteVon As Integer, ByVal intSpalteBis As Integer, ByVal intLinks As Integer, ByVal intOben As Integer, ByVal sngFaktor As Single)
             For intSpalte As Integer = intSpalteVon To intSpalteBis - 1
-                Dim objZelle As New Rectangle(intLinks, intOben, lstSpaltenbreiten(intSpalte), lstZeilenhöhen(intZeile))
+                Dim objZelle As New RectangleF(intLinks * sngFaktor, intOben * sngFaktor, lstSpaltenbreiten(intSpalte) * sngFaktor, lstZeilenhöhen(intZeile) * sngFaktor)
                 Dim objWert As structField = Zellwert(intSpalte, intZeile)
 
                 If objWert.Backcolor.A > 0 Then
@@ -176,12 +182,12 @@ Namespace UserControls
                 Dim strText As String = ValueText(intSpalte, intZeile)
                 If Not String.IsNullOrEmpty(strText) Then
                     Using objPinsel As New SolidBrush(If(objWert.Text.Color.A > 0, objWert.Text.Color, ForeColor))
-                        objGraphics.DrawString(strText, If(objWert.Text.Font, Font), objPinsel, New RectangleF(objZelle.X + 2, objZelle.Y, objZelle.Width - 4, objZelle.Height), If(objWert.Text.TextFormat, StringFormat.GenericDefault))
+                        objGraphics.DrawString(strText, If(objWert.Text.Font, Font), objPinsel, New RectangleF(objZelle.X + 2 * sngFaktor, objZelle.Y, objZelle.Width - 4 * sngFaktor, objZelle.Height), If(objWert.Text.TextFormat, StringFormat.GenericDefault))
                     End Using
                 End If
                 If GridLines Then
                     Using objStift As New Pen(GridColor)
-                        objGraphics.DrawRectangle(objStift, objZelle)
+                        objGraphics.DrawRectangle(objStift, objZelle.X, objZelle.Y, objZelle.Width, objZelle.Height)
                     End Using
                 End If
                 intLinks += lstSpaltenbreiten(intSpalte)
