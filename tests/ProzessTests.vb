@@ -58,7 +58,8 @@ Public Class ProzessTests
         Dim objAusgabe = objProgramm.StandardOutput.ReadToEndAsync()
         Assert.True(objProgramm.WaitForExit(60000))
         Dim objVersion As Version = GetType(frmHaupt).Assembly.GetName().Version
-        Assert.StartsWith("Version " & objVersion.Major & "." & objVersion.Minor & "." & objVersion.Build, objFehler.Result)
+        ' Mono's X11 layer may write a warning of its own before the report.
+        Assert.Matches("(?m)^Version " & objVersion.Major & "\." & objVersion.Minor & "\." & objVersion.Build & "\b", objFehler.Result)
         Assert.Contains("IOException", objFehler.Result)
     End Sub
 
