@@ -62,8 +62,8 @@ Partial Friend Class frmHaupt
 
             For Each objDatenZeile As dsSearchBackups.InhaltRow In objDatenTabelele.Rows
                 ' Each field is wrapped in double quotes and separated by commas. A folder row
-                ' holds its own path; a file row's path and name are joined. The date uses the current culture's short date plus long
-                ' time, e.g. "…","1024","…","…".
+                ' holds its own path; a file row's path and name are joined. The date uses the
+                ' current culture's short date plus long time, e.g. "…","1024","…","…".
                 objStreamWriter.WriteLine("""" & If(objDatenZeile.Ordner, objDatenZeile.Ordnerpfad, objDatenZeile.Ordnerpfad & objDatenZeile.Name) & """,""" & objDatenZeile.Dateigroesse.ToString & """,""" & objDatenZeile.Datum.ToShortDateString & " " & objDatenZeile.Datum.ToLongTimeString() & """,""" & objDatenZeile.Beschreibung & """")
             Next
 
