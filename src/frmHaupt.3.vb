@@ -453,6 +453,7 @@ Partial Friend Class frmHaupt
         objGraphics = Graphics.FromHwnd(Me.Handle)
         'Anmerkung das ergebniss könnte auch immer 1 sein
         lngZeilenhöhe = CInt(Math.Ceiling(objGraphics.MeasureString(objCacheBDO.NULL, objCacheBDO.FontFett).Height)) + 1
+        objGraphics.Dispose()
 
         With objfrmDruckansicht.ustDruckansicht
             .LicenseKey = objCacheBDO.LIZENZSCHLÜSSEL_USER_TABLE
@@ -602,6 +603,7 @@ Partial Friend Class frmHaupt
         objGraphics = Graphics.FromHwnd(Me.Handle)
         'Anmerkung das ergebniss könnte auch immer 1 sein
         lngZeilenhöhe = CInt(Math.Ceiling(objGraphics.MeasureString(objCacheBDO.NULL, objCacheBDO.FontFett).Height)) + 1
+        objGraphics.Dispose()
 
         With objfrmDruckansicht.ustDruckansicht
             .LicenseKey = objCacheBDO.LIZENZSCHLÜSSEL_USER_TABLE

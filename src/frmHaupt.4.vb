@@ -83,6 +83,7 @@ Partial Friend Class frmHaupt
         objFormHinzufügen.AlteMediumID = CType(CType(MedienBindingSource.Current, DataRowView)("ID"), Long)
 
         objFormHinzufügen.ShowDialog()
+        objFormHinzufügen.Dispose()
     End Sub
 
     ''' <summary>
@@ -127,6 +128,7 @@ Partial Friend Class frmHaupt
                 objFormular.txtImportdatei.Text = importdatei
 
                 objFormular.ShowDialog()
+                objFormular.Dispose()
             Next
 
             ' The media list is reloaded once, after all imports.

@@ -34,7 +34,7 @@ Partial Friend Class frmHinzufügen
     ''' <summary>
     ''' Used only by auswerfen to open the drive door through MCI.
     ''' </summary>
-    Private Declare Function mciSendString Lib "winmm.dll" Alias "mciSendStringA" (ByVal lpstrCommand As String, ByVal lpstrReturnString As String, ByVal uReturnLength As Long, ByVal hWndCallback As Long) As Long
+    Private Declare Function mciSendString Lib "winmm.dll" Alias "mciSendStringA" (ByVal lpstrCommand As String, ByVal lpstrReturnString As String, ByVal uReturnLength As Integer, ByVal hWndCallback As IntPtr) As Integer
 
     ''' <summary>
     ''' Must be set before the form loads, because Load picks the captions and prefills the fields
@@ -551,6 +551,7 @@ Partial Friend Class frmHinzufügen
 
                     ' Eintrag zur Datenbank hinzufügen
                     objSQLiteCommand.CommandText = objCacheBDO.SQL_INHALT_INSERT
+                    objSQLiteCommand.Parameters.Clear()
                     objSQLiteCommand.Parameters.AddWithValue("@Name", Dateien(i))
                     objSQLiteCommand.Parameters.AddWithValue("@Ordner", False)
                     objSQLiteCommand.Parameters.AddWithValue("@Dateigroesse", Dateigröße)
@@ -606,6 +607,7 @@ Partial Friend Class frmHinzufügen
                     If (objFileAttributes And FileAttributes.ReparsePoint) <> FileAttributes.ReparsePoint Then
 
                         objSQLiteCommand.CommandText = objCacheBDO.SQL_INHALT_INSERT
+                        objSQLiteCommand.Parameters.Clear()
                         objSQLiteCommand.Parameters.AddWithValue("@Name", Ordner(i).Substring(strElternOrdner.Length))
                         objSQLiteCommand.Parameters.AddWithValue("@Ordner", True)
                         ' -1 marks a folder, as for the root row.

@@ -23,7 +23,7 @@ Public Class frmImport
     Dim lngInhaltID, lngInhaltIDAnfang As Long
     Dim decSumDateigröße As Decimal
     Dim lngCountDateien, lngCountOrdner As Long
-    Dim strOrdnerliste, strDateiliste As String()()
+    Dim strOrdnerliste As String()() = {}, strDateiliste As String()() = {}
     Dim lngInhaltIDOrdner() As Long
 
     Private Sub frmImport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -105,9 +105,14 @@ Public Class frmImport
 
         'Kopfdaten einlesen
         strImport = objStreamReader.ReadLine
-        ' Fields 1 and 2 of this header are stored with the medium. An empty file makes ReadLine
-        ' return Nothing, and Split then throws. A header with fewer than three fields throws at
-        ' the insert below.
+        ' Fields 1 and 2 of this header are stored with the medium. An empty file can't be
+        ' imported. A header with fewer than three fields throws at the insert below.
+        If strImport Is Nothing Then
+            objStreamReader.Close()
+            objCommon.öffneHilfe(objRDDLL.RDString(objCacheBDO.PfadRessourceDateiSprache, 1025))
+            Application.UseWaitCursor = False
+            Exit Sub
+        End If
         strSplit = strImport.Split("|"c)
 
         'Ordnerliste einlesen
@@ -117,8 +122,9 @@ Public Class frmImport
         strImport = objStreamReader.ReadLine
 
         Dim i As Integer
-        ' The folder block ends at the first empty line. The file block follows it.
-        Do Until strImport = String.Empty Or objStreamReader.EndOfStream = True
+        ' The folder block ends at the first empty line or at the end of the file. The file block
+        ' follows it.
+        Do Until strImport = String.Empty
             ReDim Preserve strOrdnerliste(i)
             ReDim Preserve lngInhaltIDOrdner(i)
             strOrdnerliste(i) = strImport.Split("|"c)
@@ -129,7 +135,7 @@ Public Class frmImport
         'Dateiliste einlesen
         strImport = objStreamReader.ReadLine
         i = 0
-        Do Until strImport = String.Empty Or objStreamReader.EndOfStream = True
+        Do Until strImport = String.Empty
             ReDim Preserve strDateiliste(i)
             strDateiliste(i) = strImport.Split("|"c)
             i += 1
@@ -156,99 +162,115 @@ Public Class frmImport
         objSQLiteCommand.CommandText = "BEGIN TRANSACTION;"
         objSQLiteCommand.ExecuteNonQuery()
 
-        decSumDateigröße = 0
-        lngCountDateien = 0
-        lngCountOrdner = 0
+        Try
+            decSumDateigröße = 0
+            lngCountDateien = 0
+            lngCountOrdner = 0
 
-        'Mediumsknoten einfügen
-        objCommon.objInhaltTableAdapter.Insert(String.Empty, True, -1, #1/1/1970#, "\", -1, lngMediumID, String.Empty)
-        lngInhaltID = CInt(objCommon.objInhaltTableAdapter.ScalarMaxID)
-        ' Adding 1 back gives the root node. For example, if the root gets ID 42, then Anfang is
-        ' 41 and orphan folders attach to 42.
-        lngInhaltIDAnfang = lngInhaltID - 1
-        ' The root node is counted as a folder in the medium totals.
-        lngCountOrdner += 1
-
-        'Ordnerliste verarbeiten
-        For i = 0 To strOrdnerliste.GetUpperBound(0)
-            Dim lngElternID As Long
-
-            lngElternID = holeElternOrdnerID(i)
-            If lngElternID = -1 Then
-                lngElternID = lngInhaltIDAnfang + 1
-            End If
-
-            'Ordner einfügen
-            Dim strPfad, strName As String
-            strPfad = strOrdnerliste(i)(0)
-            strName = strPfad.Substring(strPfad.LastIndexOf("\") + 1)
-            objSQLiteCommand.CommandText = objCacheBDO.SQL_INHALT_INSERT
-            objSQLiteCommand.Parameters.AddWithValue("@Name", strName)
-            objSQLiteCommand.Parameters.AddWithValue("@Ordner", True)
-            objSQLiteCommand.Parameters.AddWithValue("@Dateigroesse", -1)
-            objSQLiteCommand.Parameters.AddWithValue("@Datum", CDate(strOrdnerliste(i)(2)))
-            objSQLiteCommand.Parameters.AddWithValue("@Ordnerpfad", strPfad)
-            objSQLiteCommand.Parameters.AddWithValue("@ElternID", lngElternID)
-            objSQLiteCommand.Parameters.AddWithValue("@MediumID", lngMediumID)
-            objSQLiteCommand.Parameters.AddWithValue("@Beschreibung", strOrdnerliste(i)(3))
-            objSQLiteCommand.ExecuteNonQuery()
-            ' IDs are predicted by counting rather than read back. This only holds while every
-            ' insert here receives the next consecutive ID.
-            lngInhaltID += 1
-            lngInhaltIDOrdner(i) = lngInhaltID
+            'Mediumsknoten einfügen
+            objCommon.objInhaltTableAdapter.Insert(String.Empty, True, -1, #1/1/1970#, "\", -1, lngMediumID, String.Empty)
+            lngInhaltID = CInt(objCommon.objInhaltTableAdapter.ScalarMaxID)
+            ' Adding 1 back gives the root node. For example, if the root gets ID 42, then Anfang is
+            ' 41 and orphan folders attach to 42.
+            lngInhaltIDAnfang = lngInhaltID - 1
+            ' The root node is counted as a folder in the medium totals.
             lngCountOrdner += 1
 
-            'Anzeige aktualisieren
-            If (lngInhaltIDAnfang - lngInhaltID) Mod 100 = 0 Then
-                lblStatus.Text = objRDDLL.RDString(objCacheBDO.PfadRessourceDateiSprache, 1041).Replace("%1", (lngInhaltID - lngInhaltIDAnfang).ToString("N0")).Replace("%2", (Now - objStartzeit).TotalSeconds.ToString)
+            'Ordnerliste verarbeiten
+            For i = 0 To strOrdnerliste.GetUpperBound(0)
+                Dim lngElternID As Long
 
-                Application.DoEvents()
-            End If
+                lngElternID = holeElternOrdnerID(i)
+                If lngElternID = -1 Then
+                    lngElternID = lngInhaltIDAnfang + 1
+                End If
 
-            'Dateien einfügen
-            lngElternID = lngInhaltID
-            ' The trailing backslash keeps folder "a" from matching the files of folder "ab".
-            strPfad = strPfad & "\"
-            ' The whole file list is scanned once per folder, so the work grows as folders times
-            ' files.
-            For y As Integer = 0 To strDateiliste.GetUpperBound(0)
-                ' A file is stored only if it lies directly in this folder. Files deeper down
-                ' belong to their own folder's pass. Files under no listed folder are never
-                ' stored.
-                If strDateiliste(y)(0).Length > strPfad.Length Then
-                    If strDateiliste(y)(0).Substring(0, strPfad.Length) = strPfad Then
-                        strName = strDateiliste(y)(0).Substring(strPfad.Length)
-                        If strName.Contains("\") = False Then
-                            'Datei einfügen
-                            objSQLiteCommand.CommandText = objCacheBDO.SQL_INHALT_INSERT
-                            objSQLiteCommand.Parameters.AddWithValue("@Name", strName)
-                            objSQLiteCommand.Parameters.AddWithValue("@Ordner", False)
-                            objSQLiteCommand.Parameters.AddWithValue("@Dateigroesse", strDateiliste(y)(1))
-                            objSQLiteCommand.Parameters.AddWithValue("@Datum", CDate(strDateiliste(y)(3)))
-                            objSQLiteCommand.Parameters.AddWithValue("@Ordnerpfad", strPfad)
-                            objSQLiteCommand.Parameters.AddWithValue("@ElternID", lngElternID)
-                            objSQLiteCommand.Parameters.AddWithValue("@MediumID", lngMediumID)
-                            objSQLiteCommand.Parameters.AddWithValue("@Beschreibung", strDateiliste(y)(4))
-                            objSQLiteCommand.ExecuteNonQuery()
-                            lngInhaltID += 1
-                            lngCountDateien += 1
-                            decSumDateigröße += CDec(strDateiliste(y)(1))
+                'Ordner einfügen
+                Dim strPfad, strName As String
+                strPfad = strOrdnerliste(i)(0)
+                strName = strPfad.Substring(strPfad.LastIndexOf("\") + 1)
+                objSQLiteCommand.CommandText = objCacheBDO.SQL_INHALT_INSERT
+                objSQLiteCommand.Parameters.Clear()
+                objSQLiteCommand.Parameters.AddWithValue("@Name", strName)
+                objSQLiteCommand.Parameters.AddWithValue("@Ordner", True)
+                objSQLiteCommand.Parameters.AddWithValue("@Dateigroesse", -1)
+                objSQLiteCommand.Parameters.AddWithValue("@Datum", CDate(strOrdnerliste(i)(2)))
+                objSQLiteCommand.Parameters.AddWithValue("@Ordnerpfad", strPfad)
+                objSQLiteCommand.Parameters.AddWithValue("@ElternID", lngElternID)
+                objSQLiteCommand.Parameters.AddWithValue("@MediumID", lngMediumID)
+                objSQLiteCommand.Parameters.AddWithValue("@Beschreibung", strOrdnerliste(i)(3))
+                objSQLiteCommand.ExecuteNonQuery()
+                ' IDs are predicted by counting rather than read back. This only holds while every
+                ' insert here receives the next consecutive ID.
+                lngInhaltID += 1
+                lngInhaltIDOrdner(i) = lngInhaltID
+                lngCountOrdner += 1
 
-                            'Anzeige aktualisieren
-                            If (lngInhaltIDAnfang - lngInhaltID) Mod 100 = 0 Then
-                                lblStatus.Text = objRDDLL.RDString(objCacheBDO.PfadRessourceDateiSprache, 1041).Replace("%1", (lngInhaltID - lngInhaltIDAnfang).ToString("N0")).Replace("%2", (Now - objStartzeit).TotalSeconds.ToString)
+                'Anzeige aktualisieren
+                If (lngInhaltIDAnfang - lngInhaltID) Mod 100 = 0 Then
+                    lblStatus.Text = objRDDLL.RDString(objCacheBDO.PfadRessourceDateiSprache, 1041).Replace("%1", (lngInhaltID - lngInhaltIDAnfang).ToString("N0")).Replace("%2", (Now - objStartzeit).TotalSeconds.ToString)
 
-                                Application.DoEvents()
+                    Application.DoEvents()
+                End If
+
+                'Dateien einfügen
+                lngElternID = lngInhaltID
+                ' The trailing backslash keeps folder "a" from matching the files of folder "ab".
+                strPfad = strPfad & "\"
+                ' The whole file list is scanned once per folder, so the work grows as folders times
+                ' files.
+                For y As Integer = 0 To strDateiliste.GetUpperBound(0)
+                    ' A file is stored only if it lies directly in this folder. Files deeper down
+                    ' belong to their own folder's pass. Files under no listed folder are never
+                    ' stored.
+                    If strDateiliste(y)(0).Length > strPfad.Length Then
+                        If strDateiliste(y)(0).Substring(0, strPfad.Length) = strPfad Then
+                            strName = strDateiliste(y)(0).Substring(strPfad.Length)
+                            If strName.Contains("\") = False Then
+                                'Datei einfügen
+                                objSQLiteCommand.CommandText = objCacheBDO.SQL_INHALT_INSERT
+                                objSQLiteCommand.Parameters.Clear()
+                                objSQLiteCommand.Parameters.AddWithValue("@Name", strName)
+                                objSQLiteCommand.Parameters.AddWithValue("@Ordner", False)
+                                objSQLiteCommand.Parameters.AddWithValue("@Dateigroesse", strDateiliste(y)(1))
+                                objSQLiteCommand.Parameters.AddWithValue("@Datum", CDate(strDateiliste(y)(3)))
+                                objSQLiteCommand.Parameters.AddWithValue("@Ordnerpfad", strPfad)
+                                objSQLiteCommand.Parameters.AddWithValue("@ElternID", lngElternID)
+                                objSQLiteCommand.Parameters.AddWithValue("@MediumID", lngMediumID)
+                                objSQLiteCommand.Parameters.AddWithValue("@Beschreibung", strDateiliste(y)(4))
+                                objSQLiteCommand.ExecuteNonQuery()
+                                lngInhaltID += 1
+                                lngCountDateien += 1
+                                decSumDateigröße += CDec(strDateiliste(y)(1))
+
+                                'Anzeige aktualisieren
+                                If (lngInhaltIDAnfang - lngInhaltID) Mod 100 = 0 Then
+                                    lblStatus.Text = objRDDLL.RDString(objCacheBDO.PfadRessourceDateiSprache, 1041).Replace("%1", (lngInhaltID - lngInhaltIDAnfang).ToString("N0")).Replace("%2", (Now - objStartzeit).TotalSeconds.ToString)
+
+                                    Application.DoEvents()
+                                End If
                             End If
                         End If
                     End If
-                End If
+                Next
             Next
-        Next
 
-        'Transaktion beenden
-        objSQLiteCommand.CommandText = "END TRANSACTION;"
-        objSQLiteCommand.ExecuteNonQuery()
+            'Transaktion beenden
+            objSQLiteCommand.CommandText = "END TRANSACTION;"
+            objSQLiteCommand.ExecuteNonQuery()
+        Catch ex As Exception
+            ' A line that can't be stored, such as a date that can't be read, undoes the whole import,
+            ' the medium included, before the error is reported.
+            objSQLiteCommand.CommandText = "ROLLBACK TRANSACTION;"
+            objSQLiteCommand.ExecuteNonQuery()
+            objSQLiteConnextion.Close()
+            objCommon.objInhaltTableAdapter.DeleteByMediumID(lngMediumID)
+            Dim tblMedien As dsSearchBackups.MedienDataTable = objCommon.objMedienTableAdapter.GetDataByID(lngMediumID)
+            tblMedien(0).Delete()
+            objCommon.objMedienTableAdapter.Update(tblMedien)
+            Application.UseWaitCursor = False
+            Throw
+        End Try
 
         'Verbindung zur Datenbank schließen
         objSQLiteConnextion.Close()

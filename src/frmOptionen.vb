@@ -86,6 +86,7 @@ Friend Class frmOptionen
     Private Sub picBenutzerfeld1Hinzufügen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picBenutzerfeld1Hinzufügen.Click
         Dim neuerWert As String
         neuerWert = InputBox(objRDDLL.RDString(objCacheBDO.PfadRessourceDateiSprache, 621), objRDDLL.RDString(objCacheBDO.PfadRessourceDateiSprache, 622))
+        If neuerWert = String.Empty Then Exit Sub
         objCommon.objBenutzerfeld1TableAdapter.Insert(neuerWert)
         ' Insert writes straight to the database and not to the DataSet, so the table is refilled
         ' to show the new row with its ID.
@@ -100,6 +101,7 @@ Friend Class frmOptionen
         If cboBenutzerfeld1.SelectedIndex > -1 Then
             Dim neuerWert As String
             neuerWert = InputBox(objRDDLL.RDString(objCacheBDO.PfadRessourceDateiSprache, 623), objRDDLL.RDString(objCacheBDO.PfadRessourceDateiSprache, 624), cboBenutzerfeld1.Text)
+            If neuerWert = String.Empty Then Exit Sub
             ' The update is keyed by ID (ValueMember), so renaming works even when several entries
             ' share the same text.
             objCommon.objBenutzerfeld1TableAdapter.UpdateByID(neuerWert, cboBenutzerfeld1.SelectedValue)
@@ -132,6 +134,7 @@ Friend Class frmOptionen
     Private Sub picBenutzerfeld2Hinzufügen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picBenutzerfeld2Hinzufügen.Click
         Dim neuerWert As String
         neuerWert = InputBox(objRDDLL.RDString(objCacheBDO.PfadRessourceDateiSprache, 621), objRDDLL.RDString(objCacheBDO.PfadRessourceDateiSprache, 622))
+        If neuerWert = String.Empty Then Exit Sub
         objCommon.objBenutzerfeld2TableAdapter.Insert(neuerWert)
         objCommon.objBenutzerfeld2TableAdapter.Fill(Me.dsSearchBackups.Benutzerfeld2)
         Me.Benutzerfeld2BindingSource.Position = Me.Benutzerfeld2BindingSource.Find("Auswahl", neuerWert)
@@ -141,6 +144,7 @@ Friend Class frmOptionen
         If cboBenutzerfeld2.SelectedIndex > -1 Then
             Dim neuerWert As String
             neuerWert = InputBox(objRDDLL.RDString(objCacheBDO.PfadRessourceDateiSprache, 623), objRDDLL.RDString(objCacheBDO.PfadRessourceDateiSprache, 624), cboBenutzerfeld2.Text)
+            If neuerWert = String.Empty Then Exit Sub
             objCommon.objBenutzerfeld2TableAdapter.UpdateByID(neuerWert, cboBenutzerfeld2.SelectedValue)
             objCommon.objBenutzerfeld2TableAdapter.Fill(Me.dsSearchBackups.Benutzerfeld2)
             Me.Benutzerfeld2BindingSource.Position = Me.Benutzerfeld2BindingSource.Find("Auswahl", neuerWert)
@@ -164,6 +168,7 @@ Friend Class frmOptionen
     Private Sub picBenutzerfeld3Hinzufügen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picBenutzerfeld3Hinzufügen.Click
         Dim neuerWert As String
         neuerWert = InputBox(objRDDLL.RDString(objCacheBDO.PfadRessourceDateiSprache, 621), objRDDLL.RDString(objCacheBDO.PfadRessourceDateiSprache, 622))
+        If neuerWert = String.Empty Then Exit Sub
         objCommon.objBenutzerfeld3TableAdapter.Insert(neuerWert)
         objCommon.objBenutzerfeld3TableAdapter.Fill(Me.dsSearchBackups.Benutzerfeld3)
         Me.Benutzerfeld3BindingSource.Position = Me.Benutzerfeld3BindingSource.Find("Auswahl", neuerWert)
@@ -173,6 +178,7 @@ Friend Class frmOptionen
         If cboBenutzerfeld3.SelectedIndex > -1 Then
             Dim neuerWert As String
             neuerWert = InputBox(objRDDLL.RDString(objCacheBDO.PfadRessourceDateiSprache, 623), objRDDLL.RDString(objCacheBDO.PfadRessourceDateiSprache, 624), cboBenutzerfeld3.Text)
+            If neuerWert = String.Empty Then Exit Sub
             objCommon.objBenutzerfeld3TableAdapter.UpdateByID(neuerWert, cboBenutzerfeld3.SelectedValue)
             objCommon.objBenutzerfeld3TableAdapter.Fill(Me.dsSearchBackups.Benutzerfeld3)
             Me.Benutzerfeld3BindingSource.Position = Me.Benutzerfeld3BindingSource.Find("Auswahl", neuerWert)

@@ -56,13 +56,14 @@ Public Class frmSchnellsuche
     End Sub
 
     ''' <summary>
-    ''' Single quotes are doubled so a label containing ' does not break the filter expression.
-    ''' Empty text gives LIKE '%%', which shows every medium again.
+    ''' The filter's wildcard and bracket characters are put in brackets and single quotes are
+    ''' doubled, so that they are searched for as typed. Empty text gives LIKE '%%', which shows
+    ''' every medium again.
     ''' </summary>
     Private Sub txtBezeichnung_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBezeichnung.TextChanged
 
         'Filter setzen
-        Me.MedienBindingSource.Filter = "Bezeichnung LIKE '%" & Me.txtBezeichnung.Text.Replace("'", "''") & "%'"
+        Me.MedienBindingSource.Filter = "Bezeichnung LIKE '%" & System.Text.RegularExpressions.Regex.Replace(Me.txtBezeichnung.Text, "[\[\]*%]", "[$0]").Replace("'", "''") & "%'"
 
         'Ersten Eintrag aufrufen
         If Me.lstDatenträger.Items.Count > 0 Then Me.lstDatenträger.SelectedIndex = 0

@@ -57,11 +57,11 @@ Friend Class frmStatistik
         lblGesamtanzahlOrdner.Text = gesamtzahlOrdner.ToString("N0")
         lblGesamtanzahlDateien.Text = gesamtzahlDateien.ToString("N0")
 
-        ' With no media the average size is 0, because Decimal.Divide would throw on a zero
-        ' divisor.
+        ' With no media the averages are 0, because Decimal.Divide would throw on a zero divisor
+        ' and the counts would give NaN.
         Dim durchschnitsgröße As Double = If(medienanzahl = 0, 0, Convert.ToDouble(Decimal.Divide(gesamtgröße, medienanzahl)))
-        Dim durchschnittsanzahlOrdner As Double = gesamtzahlOrdner / medienanzahl
-        Dim durchschnittsanzahlDateien As Double = gesamtzahlDateien / medienanzahl
+        Dim durchschnittsanzahlOrdner As Double = If(medienanzahl = 0, 0, gesamtzahlOrdner / medienanzahl)
+        Dim durchschnittsanzahlDateien As Double = If(medienanzahl = 0, 0, gesamtzahlDateien / medienanzahl)
 
         lblDurchschnittsgröße.Text = durchschnitsgröße.ToString("N2") & " Bytes (" & (durchschnitsgröße / objCacheBDO.BYTES_TO_GB).ToString("N2") & " GB" & ")"
         lblDurchschnittsanzahlOrdner.Text = durchschnittsanzahlOrdner.ToString("N2")

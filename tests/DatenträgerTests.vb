@@ -48,10 +48,22 @@ Public Class DatenträgerTests
         Finally
             Entferne(lngMedium)
         End Try
+
+        ' A listing may end on its last line, with no empty line after it, and may have no files.
+        For Each objFall In {New With {.Zeilen = "\a|0|2020-02-01 10:00:00|" & vbCrLf & vbCrLf & "\a\b.txt|1|x|2020-02-01 10:00:00|" & vbCrLf & "\a\c.txt|2|x|2020-02-01 10:00:00|", .Dateien = 2L, .Ordner = 2L},
+                             New With {.Zeilen = "\a|0|2020-02-01 10:00:00|" & vbCrLf & "\a\b|0|2020-02-01 10:00:00|", .Dateien = 0L, .Ordner = 3L}}
+            Dim strDatei As String = Path.Combine(Path.GetTempPath(), "Ende.idx")
+            File.WriteAllText(strDatei, "SearchBackups|1|UDF" & vbCrLf & vbCrLf & objFall.Zeilen)
+            lngMedium = Importiere(strDatei)
+            Dim objMedium As dsSearchBackups.MedienRow = Common.Instance.objMedienTableAdapter.GetDataByID(lngMedium)(0)
+            Entferne(lngMedium)
+            Assert.Equal(objFall.Dateien, CLng(objMedium("Dateianzahl")))
+            Assert.Equal(objFall.Ordner, CLng(objMedium("Ordneranzahl")))
+        Next
     End Sub
 
     <Fact>
-    Public Sub ImportOhneNameOhneDateiUndÜberDerGrenzeDerFreienVersion()
+    Public Sub ImportOhneNameOhneDateiMitUnlesbaremDatumUndÜberDerGrenzeDerFreienVersion()
         Dim strDatei As String = Disk("Grenze")
         Ausführen(Sub() Hauptfenster().mnuDatenImportieren.PerformClick(), Datei(strDatei),
                   Sub(frmDialog)
@@ -70,6 +82,15 @@ Public Class DatenträgerTests
                                Assert.Equal(Text(1025), LetzteHilfe())
                                frmDialog.Close()
                            End Sub)
+        ' A date that can't be read ends the import with nothing of it stored.
+        Dim lngVorher As Long = Medienanzahl()
+        Ausführen(Sub() Hauptfenster().mnuDatenImportieren.PerformClick(),
+                  Datei(Listing("Datum", "SearchBackups|1|UDF", "", "\docs|0|2020-02-01 10:00:00|", "\docs\x|0|kein Datum|", "", "\docs\a.txt|1|x|2020-02-01 10:00:00|")),
+                  Sub(frmDialog)
+                      Assert.ThrowsAny(Of InvalidCastException)(Sub() CType(frmDialog, frmImport).cmdImportieren.PerformClick())
+                      frmDialog.Close()
+                  End Sub)
+        Assert.Equal(lngVorher, Medienanzahl())
 
         Dim lstNeu As New List(Of Long)
         Try
@@ -159,6 +180,8 @@ Public Class DatenträgerTests
             Ausführen(Sub() Hauptfenster().mnuDatenträgerSchnellsuche.PerformClick(),
                       Sub(frmDialog)
                           Dim frmSuche As frmSchnellsuche = CType(frmDialog, frmSchnellsuche)
+                          frmSuche.txtBezeichnung.Text = "Disk["
+                          Assert.Equal(0, frmSuche.lstDatenträger.Items.Count)
                           frmSuche.txtBezeichnung.Text = "disk09"
                           Assert.Equal("Disk09", frmSuche.lstDatenträger.Text)
                           frmSuche.cmdZeigeDatenträger.PerformClick()

@@ -116,6 +116,10 @@ Public Class MenüTests
             Ausführen(Sub()
                           Dim frmOpt As New frmOptionen()
                           frmOpt.Show()
+                          ' An input box cancelled leaves the entries as they are.
+                          Klicke(frmOpt.picBenutzerfeld3Hinzufügen)
+                          Klicke(frmOpt.picBenutzerfeld3Ändern)
+                          Assert.Equal(lstVorher, Einträge(objFeld3))
                           Klicke(frmOpt.picBenutzerfeld3Hinzufügen)
                           Assert.Contains("Keller", Einträge(objFeld3))
                           Assert.Equal("Keller", frmOpt.cboBenutzerfeld3.Text)
@@ -130,7 +134,7 @@ Public Class MenüTests
                           frmOpt.txtBenutzerfeld5Name.Text = "Regal-Nr"
                           frmOpt.cmdÜbernehmen.PerformClick()
                           frmOpt.Close()
-                      End Sub, Eingabe("Keller"), Eingabe("Dachboden"))
+                      End Sub, Antwort(DialogResult.Cancel), Antwort(DialogResult.Cancel), Eingabe("Keller"), Eingabe("Dachboden"))
             Assert.Equal("Regal-Nr", Einstellung("Benutzerfeld5Name"))
         Finally
             Entferne(lngMedium)
