@@ -45,13 +45,13 @@ Public Class Common
     ''' <remarks></remarks>
     Private Sub New()
         ' Each adapter gets its own connection object, all pointing at the same database file.
-        ' holeOleDbConnection only creates a connection and does not open it.
-        objBenutzerfeld1TableAdapter.Connection = holeOleDbConnection()
-        objBenutzerfeld2TableAdapter.Connection = holeOleDbConnection()
-        objBenutzerfeld3TableAdapter.Connection = holeOleDbConnection()
-        objEinstellungenTableAdapter.Connection = holeOleDbConnection()
-        objInhaltTableAdapter.Connection = holeOleDbConnection()
-        objMedienTableAdapter.Connection = holeOleDbConnection()
+        ' holeSQLiteConnection only creates a connection and does not open it.
+        objBenutzerfeld1TableAdapter.Connection = holeSQLiteConnection()
+        objBenutzerfeld2TableAdapter.Connection = holeSQLiteConnection()
+        objBenutzerfeld3TableAdapter.Connection = holeSQLiteConnection()
+        objEinstellungenTableAdapter.Connection = holeSQLiteConnection()
+        objInhaltTableAdapter.Connection = holeSQLiteConnection()
+        objMedienTableAdapter.Connection = holeSQLiteConnection()
 
         objIOOperations.init(Framework.IOOperations.IOFormatter.arabic)
 
@@ -99,7 +99,7 @@ Public Class Common
     ''' </summary>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Function holeOleDbConnection() As SQLiteConnection
+    Public Function holeSQLiteConnection() As SQLiteConnection
         Return (New SQLiteConnection("data source=" + holePfadZurDB()))
     End Function
 

@@ -17,12 +17,12 @@ Public Class frmDruckansicht
 
 #Region "Handles"
 
-    Private Sub frmInfo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmDruckansicht_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' KeyPreview lets the form see F1; the help topic is chosen by the localized caption.
         If e.KeyCode = Keys.F1 Then objCommon.öffneHilfe(Me.Text)
     End Sub
 
-    Private Sub frmDrucken_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmDruckansicht_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.Icon = My.Resources.SB
         Me.Text = objRDDLL.RDString(objCacheBDO.PfadRessourceDateiSprache, 301)
         Me.cmdZurück.Text = objRDDLL.RDString(objCacheBDO.PfadRessourceDateiSprache, 311)

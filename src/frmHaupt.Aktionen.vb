@@ -20,7 +20,7 @@ Partial Friend Class frmHaupt
     ''' <summary>
     ''' Alle Inhalte eines Datenträgers als Textdatei ausgeben.
     ''' </summary>
-    Private Sub exportiereDatenträgerinhaltAlsCVS()
+    Private Sub exportiereDatenträgerinhaltAlsCSV()
         Dim objFileDialog As New SaveFileDialog
         objFileDialog.Title = cboDatenträgerAktion.SelectedItem.ToString
         objFileDialog.Filter = objRDDLL.RDString(objCacheBDO.PfadRessourceDateiSprache, 206)
@@ -151,7 +151,7 @@ Partial Friend Class frmHaupt
             Application.DoEvents()
 
             Dim objSQLiteCommand As New SQLiteCommand
-            Dim objSQLiteConnection As SQLiteConnection = objCommon.holeOleDbConnection()
+            Dim objSQLiteConnection As SQLiteConnection = objCommon.holeSQLiteConnection()
 
             objSQLiteConnection.Open()
             objSQLiteCommand.Connection = objSQLiteConnection

@@ -401,7 +401,7 @@ Partial Friend Class frmHaupt
             Case 1
                 druckeDatenträgerinhalt()
             Case 2
-                exportiereDatenträgerinhaltAlsCVS()
+                exportiereDatenträgerinhaltAlsCSV()
             Case 3
                 leseDatenträgerNeuEin()
             Case 4

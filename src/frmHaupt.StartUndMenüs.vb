@@ -484,7 +484,7 @@ Partial Friend Class frmHaupt
     End Sub
 
     Private Sub mnuDatenträgerinhaltCSVExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDatenträgerinhaltCSVExport.Click
-        exportiereDatenträgerinhaltAlsCVS()
+        exportiereDatenträgerinhaltAlsCSV()
     End Sub
 
     Private Sub mnuDatenträgerNeuEinlesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDatenträgerNeuEinlesen.Click

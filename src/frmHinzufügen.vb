@@ -185,7 +185,7 @@ Partial Friend Class frmHinzufügen
     Public Sub CDREventArrived(ByVal sender As Object, ByVal e As EventArrivedEventArgs)
         Dim objPropertyData As PropertyData
         Dim objTargetInstance As ManagementBaseObject
-        Dim delegate1 As New updateDriveLaufwerk(AddressOf updateDriveLaufwerkWorker)
+        Dim objUpdateDriveLaufwerk As New updateDriveLaufwerk(AddressOf updateDriveLaufwerkWorker)
 
 
         objPropertyData = e.NewEvent.Properties.Item("TargetInstance")
@@ -195,7 +195,7 @@ Partial Friend Class frmHinzufügen
             If Not objTargetInstance.Properties("VolumeName").Value Is Nothing Then
                 ' Invoke blocks until the UI thread runs the worker. The waiting loops in the
                 ' click handler pump messages with DoEvents, so the call can complete during them.
-                Invoke(delegate1, objTargetInstance.Properties("DeviceID").Value.ToString)
+                Invoke(objUpdateDriveLaufwerk, objTargetInstance.Properties("DeviceID").Value.ToString)
             Else
                 blnDatenträgenBereit = False
             End If
@@ -219,7 +219,7 @@ Partial Friend Class frmHinzufügen
 
         Try
             lblDatenträgerLabel.Text = objDriveInfo.VolumeLabel
-        Catch expex As Exception
+        Catch ex As Exception
             lblDatenträgerLabel.Text = "-"
         End Try
 
@@ -227,7 +227,7 @@ Partial Friend Class frmHinzufügen
             ' N0 gives thousand separators in the current culture. For example, 734003200 shows as
             ' "734,003,200" in en-US.
             lblDatenträgerGesamtgröße.Text = objDriveInfo.TotalSize.ToString("N0") & " Bytes (" & (objDriveInfo.TotalSize / objCacheBDO.BYTES_TO_GB).ToString("N2") & " GB)"
-        Catch expex As Exception
+        Catch ex As Exception
             lblDatenträgerGesamtgröße.Text = "-"
         End Try
 
@@ -395,7 +395,7 @@ Partial Friend Class frmHinzufügen
         End If
 
         ' Inhalt sammeln
-        objSQLiteConnextion = objCommon.holeOleDbConnection()
+        objSQLiteConnextion = objCommon.holeSQLiteConnection()
         objSQLiteConnextion.Open()
         objSQLiteCommand.Connection = objSQLiteConnextion
         ' One transaction around all content inserts. Without it, SQLite commits each insert

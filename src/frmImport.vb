@@ -8,7 +8,7 @@ Public Class frmImport
     ''' <summary>
     ''' This only fires because KeyPreview is on. The form title is passed as the help topic.
     ''' </summary>
-    Private Sub frmHinzufügen_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmImport_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F1 Then
             objCommon.öffneHilfe(Me.Text)
         End If
@@ -152,7 +152,7 @@ Public Class frmImport
         lngMediumID = CInt(objCommon.objMedienTableAdapter.ScalarMaxID)
 
         'Verbindung zur Datenbank herstellen
-        objSQLiteConnextion = objCommon.holeOleDbConnection()
+        objSQLiteConnextion = objCommon.holeSQLiteConnection()
 
         'Verbindung zur Datenbank öffnen
         objSQLiteConnextion.Open()

@@ -48,7 +48,7 @@ Public Class frmSuchen
         End If
 
         Application.UseWaitCursor = True
-        Using objSQLiteConnection As SQLiteConnection = objCommon.holeOleDbConnection()
+        Using objSQLiteConnection As SQLiteConnection = objCommon.holeSQLiteConnection()
             Dim objSQLiteCommand As New SQLiteCommand("SELECT Inhalt.ID, Inhalt.Name, Inhalt.Ordnerpfad, Medien.Bezeichnung FROM Inhalt INNER JOIN Medien ON Medien.ID = Inhalt.MediumID WHERE Inhalt.ElternID > -1 AND Inhalt.Name LIKE @Suchbegriff ORDER BY Inhalt.Name COLLATE NOCASE", objSQLiteConnection)
             objSQLiteCommand.Parameters.AddWithValue("@Suchbegriff", "%" & Me.txtSuchbegriff.Text & "%")
             objSQLiteConnection.Open()

@@ -2,7 +2,7 @@ Namespace My
 
     ''' <summary>
     ''' The program's settings: the connection string of the catalogue database, the one that
-    ''' Common.holeOleDbConnection builds.
+    ''' Common.holeSQLiteConnection builds.
     ''' </summary>
     Friend NotInheritable Class MySettings
 
@@ -16,7 +16,7 @@ Namespace My
 
         Public ReadOnly Property SearchBackupsConnectionString1() As String
             Get
-                Return Common.Instance.holeOleDbConnection().ConnectionString
+                Return Common.Instance.holeSQLiteConnection().ConnectionString
             End Get
         End Property
 
