@@ -30,7 +30,7 @@ Partial Friend Class frmHaupt
 
         If objFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim objStreamWriter As System.IO.StreamWriter
-            Dim objDatenTabelele As dsSearchBackups.InhaltDataTable
+            Dim objDatenTabelle As dsSearchBackups.InhaltDataTable
 
             Application.UseWaitCursor = True
 
@@ -45,7 +45,7 @@ Partial Friend Class frmHaupt
 
             ' Requires a selected medium. Every Inhalt row of that one medium is loaded before the
             ' file is opened.
-            objDatenTabelele = objCommon.objInhaltTableAdapter.GetDataByMediumID(CType(CType(MedienBindingSource.Current, DataRowView)("ID"), Long))
+            objDatenTabelle = objCommon.objInhaltTableAdapter.GetDataByMediumID(CType(CType(MedienBindingSource.Current, DataRowView)("ID"), Long))
 
             Try
                 ' CreateText truncates an existing file. If it cannot be created, help topic 212
@@ -60,7 +60,7 @@ Partial Friend Class frmHaupt
             ' The header line from resource 209 must come before the data rows.
             objStreamWriter.WriteLine(objRDDLL.RDString(objCacheBDO.PfadRessourceDateiSprache, 209))
 
-            For Each objDatenZeile As dsSearchBackups.InhaltRow In objDatenTabelele.Rows
+            For Each objDatenZeile As dsSearchBackups.InhaltRow In objDatenTabelle.Rows
                 ' Each field is wrapped in double quotes and separated by commas. A folder row
                 ' holds its own path; a file row's path and name are joined. The date uses the
                 ' current culture's short date plus long time, e.g. "…","1024","…","…".

@@ -13,7 +13,7 @@ Partial Friend Class frmHinzufügen
 	Dim objCommon As Common = Common.Instance
 	Dim objRDDLL As RDDLL = New RDDLL
 	Dim objManagementEventWatcher As ManagementEventWatcher = Nothing
-	Dim objSQLiteConnextion As SQLiteConnection
+	Dim objSQLiteConnection As SQLiteConnection
 	Dim objSQLiteCommand As SQLiteCommand = New SQLiteCommand
     Dim objStartzeit As DateTime
     Dim lngMediumID As Long
@@ -23,7 +23,7 @@ Partial Friend Class frmHinzufügen
     Dim decSumDateigröße As Decimal
     Dim lngCountDateien As Long
     Dim lngCountOrdner As Long
-    Dim blnDatenträgenBereit As Boolean
+    Dim blnDatenträgerBereit As Boolean
     Dim strAlteSeriennummer As String
     ''' <summary>
     ''' -1 means a new medium is added; any other value is the ID of a stored medium that is read
@@ -197,7 +197,7 @@ Partial Friend Class frmHinzufügen
                 ' click handler pump messages with DoEvents, so the call can complete during them.
                 Invoke(objUpdateDriveLaufwerk, objTargetInstance.Properties("DeviceID").Value.ToString)
             Else
-                blnDatenträgenBereit = False
+                blnDatenträgerBereit = False
             End If
         End If
 
@@ -231,7 +231,7 @@ Partial Friend Class frmHinzufügen
             lblDatenträgerGesamtgröße.Text = "-"
         End Try
 
-        blnDatenträgenBereit = True
+        blnDatenträgerBereit = True
 
     End Sub
     Private Delegate Sub updateDriveLaufwerk(ByVal strLaufwerk As String)
@@ -395,9 +395,9 @@ Partial Friend Class frmHinzufügen
         End If
 
         ' Inhalt sammeln
-        objSQLiteConnextion = objCommon.holeSQLiteConnection()
-        objSQLiteConnextion.Open()
-        objSQLiteCommand.Connection = objSQLiteConnextion
+        objSQLiteConnection = objCommon.holeSQLiteConnection()
+        objSQLiteConnection.Open()
+        objSQLiteCommand.Connection = objSQLiteConnection
         ' One transaction around all content inserts. Without it, SQLite commits each insert
         ' separately, which is far slower on large discs.
         objSQLiteCommand.CommandText = "BEGIN TRANSACTION;"
@@ -413,7 +413,7 @@ Partial Friend Class frmHinzufügen
 
         objSQLiteCommand.CommandText = "END TRANSACTION;"
         objSQLiteCommand.ExecuteNonQuery()
-        objSQLiteConnextion.Close()
+        objSQLiteConnection.Close()
 
         ' New media were inserted with -1 for size, file count and folder count; this replaces
         ' them with the totals.
@@ -444,7 +444,7 @@ Partial Friend Class frmHinzufügen
 
         i = 0
         ' Waits at most 50 × 100 ms = 5 s for the ready flag, then ejects anyway.
-        While blnDatenträgenBereit = False
+        While blnDatenträgerBereit = False
             Thread.Sleep(100)
             Application.DoEvents()
 

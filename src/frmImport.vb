@@ -16,7 +16,7 @@ Public Class frmImport
     Dim objCacheBDO As CacheBDO = CacheBDO.Instance
     Dim objCommon As Common = Common.Instance
     Dim objRDDLL As New RDDLL
-    Dim objSQLiteConnextion As SQLiteConnection
+    Dim objSQLiteConnection As SQLiteConnection
     Dim objSQLiteCommand As New SQLiteCommand
     Dim objStartzeit As Date
     Dim lngMediumID As Long
@@ -152,11 +152,11 @@ Public Class frmImport
         lngMediumID = CInt(objCommon.objMedienTableAdapter.ScalarMaxID)
 
         'Verbindung zur Datenbank herstellen
-        objSQLiteConnextion = objCommon.holeSQLiteConnection()
+        objSQLiteConnection = objCommon.holeSQLiteConnection()
 
         'Verbindung zur Datenbank öffnen
-        objSQLiteConnextion.Open()
-        objSQLiteCommand.Connection = objSQLiteConnextion
+        objSQLiteConnection.Open()
+        objSQLiteCommand.Connection = objSQLiteConnection
 
         'Transaktion starten
         objSQLiteCommand.CommandText = "BEGIN TRANSACTION;"
@@ -263,7 +263,7 @@ Public Class frmImport
             ' the medium included, before the error is reported.
             objSQLiteCommand.CommandText = "ROLLBACK TRANSACTION;"
             objSQLiteCommand.ExecuteNonQuery()
-            objSQLiteConnextion.Close()
+            objSQLiteConnection.Close()
             objCommon.objInhaltTableAdapter.DeleteByMediumID(lngMediumID)
             Dim tblMedien As dsSearchBackups.MedienDataTable = objCommon.objMedienTableAdapter.GetDataByID(lngMediumID)
             tblMedien(0).Delete()
@@ -273,7 +273,7 @@ Public Class frmImport
         End Try
 
         'Verbindung zur Datenbank schließen
-        objSQLiteConnextion.Close()
+        objSQLiteConnection.Close()
 
         'Gesamtgröße und Anzahl der Datein, Ordner festhalten
         objCommon.objMedienTableAdapter.UpdateInhalt(decSumDateigröße, lngCountDateien, lngCountOrdner, lngMediumID)

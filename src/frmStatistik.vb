@@ -59,11 +59,11 @@ Friend Class frmStatistik
 
         ' With no media the averages are 0, because Decimal.Divide would throw on a zero divisor
         ' and the counts would give NaN.
-        Dim durchschnitsgröße As Double = If(medienanzahl = 0, 0, Convert.ToDouble(Decimal.Divide(gesamtgröße, medienanzahl)))
+        Dim durchschnittsgröße As Double = If(medienanzahl = 0, 0, Convert.ToDouble(Decimal.Divide(gesamtgröße, medienanzahl)))
         Dim durchschnittsanzahlOrdner As Double = If(medienanzahl = 0, 0, gesamtzahlOrdner / medienanzahl)
         Dim durchschnittsanzahlDateien As Double = If(medienanzahl = 0, 0, gesamtzahlDateien / medienanzahl)
 
-        lblDurchschnittsgröße.Text = durchschnitsgröße.ToString("N2") & " Bytes (" & (durchschnitsgröße / objCacheBDO.BYTES_TO_GB).ToString("N2") & " GB" & ")"
+        lblDurchschnittsgröße.Text = durchschnittsgröße.ToString("N2") & " Bytes (" & (durchschnittsgröße / objCacheBDO.BYTES_TO_GB).ToString("N2") & " GB" & ")"
         lblDurchschnittsanzahlOrdner.Text = durchschnittsanzahlOrdner.ToString("N2")
         lblDurchschnittsanzahlDateien.Text = durchschnittsanzahlDateien.ToString("N2")
         pbStatus.PerformStep()
