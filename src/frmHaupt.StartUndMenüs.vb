@@ -215,8 +215,8 @@ Partial Friend Class frmHaupt
         ' key.
         tvDatenträger.ImageList = New ImageList
 
-        tvDatenträger.ImageList.Images.Add("Kategorie", objRDDLL.RDPicture(My.Application.Info.DirectoryPath & "\SB.rd", 1051))
-        tvDatenträger.ImageList.Images.Add("Datenträger", objRDDLL.RDPicture(My.Application.Info.DirectoryPath & "\SB.rd", 1052))
+        tvDatenträger.ImageList.Images.Add("Kategorie", objRDDLL.RDPicture(objCacheBDO.PfadRessourceDatei, 1051))
+        tvDatenträger.ImageList.Images.Add("Datenträger", objRDDLL.RDPicture(objCacheBDO.PfadRessourceDatei, 1052))
 
         ladeBenutzerfeldBezeichnungen()
 

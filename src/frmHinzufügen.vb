@@ -51,8 +51,8 @@ Partial Friend Class frmHinzufügen
 
     Private Sub frmHinzufügen_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
-        ' 112 is Keys.F1. KeyPreview lets the form see it before the focused control does.
-        If e.KeyCode = 112 Then
+        ' KeyPreview lets the form see F1 before the focused control does.
+        If e.KeyCode = Keys.F1 Then
             objCommon.öffneHilfe(Me.Text)
             Exit Sub
         End If
@@ -355,7 +355,7 @@ Partial Friend Class frmHinzufügen
         End If
 
         ' Prüfen ob alle Eingaben gültig sind
-        If txtBezeichnung.Text = [String].Empty Then
+        If txtBezeichnung.Text = String.Empty Then
             ' Only an exactly empty name is rejected. The check runs after the serial wait, so a
             ' missing name is reported only once a disc is readable.
             objCommon.öffneHilfe(objRDDLL.RDString(objCacheBDO.PfadRessourceDateiSprache, 440))

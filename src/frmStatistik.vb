@@ -70,7 +70,7 @@ Friend Class frmStatistik
         Application.DoEvents()
 
         Dim fiDatenbank As New IO.FileInfo(objCommon.holePfadZurDB)
-        lblDatenbankgröße.Text = fiDatenbank.Length.ToString("N0") & " Bytes (" & (CDbl(fiDatenbank.Length) / CDbl(objCacheBDO.BYTES_TO_MB)).ToString("N2") & " MB)"
+        lblDatenbankgröße.Text = fiDatenbank.Length.ToString("N0") & " Bytes (" & (fiDatenbank.Length / objCacheBDO.BYTES_TO_MB).ToString("N2") & " MB)"
 
         pbStatus.PerformStep()
 
