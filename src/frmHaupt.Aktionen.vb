@@ -1,4 +1,3 @@
-Imports SearchBackups.UserTable
 Imports System.Data.SQLite
 Imports System.Windows.Forms.Keys
 

@@ -1,5 +1,4 @@
 Imports SearchBackups.frmHaupt.enumKnotenTyp
-Imports SearchBackups.basFunktionen
 Imports System.Management
 Imports System.Threading
 Imports Microsoft.Win32

@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports License
-Imports Update
 Imports System.Threading
 
 <Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
