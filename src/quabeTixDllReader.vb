@@ -4,14 +4,14 @@ Public Class quabeTixDllReader
 
     Public Enum quabeTixResults As Integer
         ''' <summary>
-        ''' Kept at -10, outside the -1 to 10 range of connResults, so both enums can share one
+        ''' Kept at -10, outside the -1 to 9 range of connResults, so both enums can share one
         ''' Select Case.
         ''' </summary>
         BKNO_ID_FAILURE = -10
     End Enum
 
     ''' <summary>
-    ''' Members after BKNO_FAILURE take implicit values 0 to 10 in order, e.g. BKNO_TIME_OUT is 10,
+    ''' Members after BKNO_FAILURE take implicit values 0 to 9 in order, e.g. BKNO_TIME_OUT is 9,
     ''' so inserting or reordering members changes the codes compared with the DLL's results.
     ''' </summary>
     Public Enum connResults As Integer
