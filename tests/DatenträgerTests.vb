@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' The jobs on media: import, browse, change, search, print, export, delete, add and re-read. Each
+''' Work on media: import, browse, change, search, print, export, delete, add and re-read. Each
 ''' test imports its own medium and removes it at its end.
 ''' </summary>
 Public Class DatenträgerTests

@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Reflection
 
 ''' <summary>
-''' The jobs of the menus Datei, Extras and ?, and the program's public calls.
+''' The menus Datei, Extras and ?, and the program's public calls.
 ''' </summary>
 Public Class MenüTests
 

@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' The jobs that end the program, run as its user runs it: the program started as a process of its
+''' What ends the program, run as its user runs it: the program started as a process of its
 ''' own, its keys typed into its main window with xdotool.
 ''' </summary>
 Public Class ProzessTests
